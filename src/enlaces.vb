@@ -128,7 +128,7 @@ Module enlaces
         ' Split sets the array size from the input, so the declared size has no effect.
         array = Split(VarIstrD.ToString, "||")
         lsf.Alignment = StringAlignment.Far
-        Oldy = 20
+        Oldy = Oldy + 20
         lftm = 0
         rect = New Rectangle(lftm, Oldy, rightm, CInt(font.GetHeight(ev.Graphics)))
         ev.Graphics.DrawString(Nameparking, font, Brushes.Black, rect, lsfc)
