@@ -4,6 +4,7 @@ Public Class Main
         cmcal1.Items.Clear()
         cmcal1.Items.Add("No Determinado")
         cmcal1.Items.Add("Módulo de Ingreso")
+        cmcal1.Items.Add("Módulo de Salida")
         cmbSizePaper.Items.Clear()
         cmbSizePaper.Items.Add("80mm")
         cmbSizePaper.Items.Add("57mm")
@@ -17,18 +18,17 @@ Public Class Main
         enlaces.Nameparking = txtname.Text
         enlaces.NamePrinter = txtimpresorafact.Text
         enlaces.RifParking = TxtRif.Text
-        ' ShowDialog blocks, so TipoTicket below is set only after the module closes.
-        If cmcal1.Text = "Módulo de Ingreso" Then
-            IniciarLo.ShowDialog()
-        ElseIf cmcal1.Text = "Módulo de Salida" Then
-            FinalizarLo.ShowDialog()
-        End If
-
         ' Any value other than "57mm", including empty, gives 0.
         If cmbSizePaper.Text = "57mm" Then
             enlaces.TipoTicket = 1 'Ticket pequeño
         Else
             enlaces.TipoTicket = 0 'Ticket normal
+        End If
+
+        If cmcal1.Text = "Módulo de Ingreso" Then
+            IniciarLo.ShowDialog()
+        ElseIf cmcal1.Text = "Módulo de Salida" Then
+            FinalizarLo.ShowDialog()
         End If
     End Sub
 
@@ -61,6 +61,8 @@ Public Class Main
         CONF_Perfil_Open()
         enlaces.Nameparking = txtname.Text
         enlaces.NamePrinter = txtimpresorafact.Text
+        enlaces.RifParking = TxtRif.Text
+        enlaces.TipoTicket = If(cmbSizePaper.Text = "57mm", 1, 0)
     End Sub
     Private Function CONF_perfil_closed() As Boolean
         Dim FilerOpen As String = enlaces.Rlocal + "Settings\OgbProf_.dat"
@@ -74,9 +76,9 @@ Public Class Main
             ' Every line starts with "Ü", so an empty field still writes a line. The line order
             ' must match the indexes read back in CONF_Perfil_Open.
             PrintLine(1, "Ü" & cmcal1.Text)
-            ' The multiline ticket text is stored on one line with each line break written as
-            ' "/&&&/". It is reversed on load.
-            PrintLine(1, "Ü" & Replace(TXp2.Text, vbCrLf, "/&&&/"))
+            ' The multiline ticket text is stored on one line with each line break (vbCrLf, or the
+            ' lone vbLf that a typed line ends with under Mono) written as "/&&&/". It is reversed on load.
+            PrintLine(1, "Ü" & Replace(Replace(TXp2.Text, vbCrLf, "/&&&/"), vbLf, "/&&&/"))
             PrintLine(1, "Ü" & txtformattick.Text)
             PrintLine(1, "Ü" & txtimpresorafact.Text)
             PrintLine(1, "Ü" & txtname.Text.ToUpper)
