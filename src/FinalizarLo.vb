@@ -5,10 +5,17 @@ Public Class FinalizarLo
         ' Zero size hides the scan field.
         Panel4.Height = 0
         Panel4.Width = 0
+        lblname.Text = enlaces.Nameparking
+        lbllahora.Text = enlaces.GetCountern
+        tmrtime_Tick(sender, e)
+    End Sub
+    Private Sub tmrtime_Tick(sender As Object, e As EventArgs) Handles tmrtime.Tick
+        lblhoy.Text = Format(Now, "dd/MM/yyyy")
     End Sub
     Private Sub txtsearch_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtsearch.KeyPress
         If e.KeyChar = ChrW(Keys.Enter) Then
             Preparaloticket(txtsearch.Text)
+            txtsearch.Clear()
         End If
     End Sub
     Sub Preparaloticket(nname As String)
@@ -29,7 +36,9 @@ Public Class FinalizarLo
                 xd = textd
             End If
             textd = Mid(nname, 9, 2) & ":" & Mid(nname, 11, 2) & ":" & Mid(nname, 13, 2)
+            lbldetalle.Text = "Ingreso: " & Format(xd, "dd/MM/yyyy") & " " & textd
             textd = Mid(nname, 15, 4)
+            lblreferencia.Text = "Ticket Número: " & textd
 
         Catch ex As Exception
 
