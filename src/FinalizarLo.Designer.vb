@@ -392,7 +392,7 @@ Partial Class FinalizarLo
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.BackColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.BackColor = System.Drawing.Color.Black
         Me.ClientSize = New System.Drawing.Size(865, 409)
         Me.Controls.Add(Me.TableLayoutPanel6)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
