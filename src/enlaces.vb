@@ -121,7 +121,9 @@ Module enlaces
         If My.Computer.FileSystem.FileExists(IMF) Then
             ' This centres the 130-pixel logo, so a width of 280 puts it at x = 75.
             Dim lpic As Integer = CInt(rightm / 2 - 65)
-            ev.Graphics.DrawImage(System.Drawing.Image.FromFile(IMF), lpic, Oldy, 130, 130)
+            Using logo As Image = System.Drawing.Image.FromFile(IMF)
+                ev.Graphics.DrawImage(logo, lpic, Oldy, 130, 130)
+            End Using
             Oldy = Oldy + 140
         End If
         Dim array(12) As String
@@ -154,7 +156,9 @@ Module enlaces
         Dim newWidth As Integer = rightm - 20
         Dim newHeight As Integer = 70
         Dim B_code As New Code128_CharacterSetB()
-        ev.Graphics.DrawImage(B_code.Generate(array(4), True), lftm + 10, Oldy, newWidth, newHeight)
+        Using barras As Image = B_code.Generate(array(4), True)
+            ev.Graphics.DrawImage(barras, lftm + 10, Oldy, newWidth, newHeight)
+        End Using
         Oldy = Oldy + newHeight
         fontnm = New Font("Arial", 7, FontStyle.Regular)
         ' "|&&&|" marks line breaks in the footer, and the measurement with width rightm accounts
