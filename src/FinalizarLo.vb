@@ -1,7 +1,7 @@
 Public Class FinalizarLo
 
     Private Sub FinalizarLo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.Text = "Salida de estacionamiento Shareware 1.0.1 - 25ST25-FR"
+        Me.Text = "Salida de estacionamiento " & enlaces.localVert
         ' Zero size hides the scan field.
         Panel4.Height = 0
         Panel4.Width = 0

@@ -1,6 +1,6 @@
 Public Class Main
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.Text = "Control de estacionamiento Shareware 1.0.1 - 25ST25-FR"
+        Me.Text = "Control de estacionamiento " & enlaces.localVert
         cmcal1.Items.Clear()
         cmcal1.Items.Add("No Determinado")
         cmcal1.Items.Add("Módulo de Ingreso")
