@@ -1,4 +1,3 @@
-Imports System.Text.Encoding
 Imports System.Drawing.Printing
 Module enlaces
     Friend Const Nmayor = "1"
@@ -37,22 +36,19 @@ Module enlaces
     Friend Function GetCountern() As Integer
         Dim N_Cont As Integer = 0
         Dim currline As String
-        Dim contline As Integer
         Dim strFileNamecont As String = Rlocal & "Settings\Iconter_.dat"
         ' A missing file counts as 0, the same as a read error.
         If My.Computer.FileSystem.FileExists(strFileNamecont) = False Then
-            Return 00
+            Return 0
         End If
         Try
-            N_Cont = 0
             FileOpen(1, strFileNamecont, OpenMode.Input)
             While Not EOF(1)
                 currline = LineInput(1)
                 ' The first character is skipped because it is the marker written by AddCounter.
                 ' If there are several lines, the last one wins, and Val gives 0 for non-numeric
                 ' text.
-                N_Cont = CInt(Val(Microsoft.VisualBasic.Mid(currline, 2)))
-                contline += 1
+                N_Cont = CInt(Val(Mid(currline, 2)))
             End While
             FileClose(1)
             Return N_Cont
@@ -99,12 +95,10 @@ Module enlaces
     Private Sub TicketInn(ByVal sender As Object, ByVal ev As Printing.PrintPageEventArgs)
         Dim font As New Font("Arial", 8, FontStyle.Bold)
         Dim fontnm As New Font("Arial", 8, FontStyle.Bold)
-        Dim lsf As New StringFormat
         Dim lsfc As New StringFormat(StringFormatFlags.NoClip)
         Dim lsfl As New StringFormat(StringFormatFlags.NoClip)
         lsfc.Alignment = StringAlignment.Center
         lsfl.Alignment = StringAlignment.Near
-        lsf.Alignment = StringAlignment.Far
         Dim Oldy As Integer
         Dim rect As Rectangle
         Dim IMF As String = Rlocal & "Settings\logo.jpg"
@@ -121,15 +115,12 @@ Module enlaces
         If My.Computer.FileSystem.FileExists(IMF) Then
             ' This centres the 130-pixel logo, so a width of 280 puts it at x = 75.
             Dim lpic As Integer = CInt(rightm / 2 - 65)
-            Using logo As Image = System.Drawing.Image.FromFile(IMF)
+            Using logo As Image = Image.FromFile(IMF)
                 ev.Graphics.DrawImage(logo, lpic, Oldy, 130, 130)
             End Using
             Oldy = Oldy + 140
         End If
-        Dim array(12) As String
-        ' Split sets the array size from the input, so the declared size has no effect.
-        array = Split(VarIstrD.ToString, "||")
-        lsf.Alignment = StringAlignment.Far
+        Dim array() As String = Split(VarIstrD.ToString, "||")
         Oldy = Oldy + 20
         lftm = 0
         rect = New Rectangle(lftm, Oldy, rightm, CInt(font.GetHeight(ev.Graphics)))
