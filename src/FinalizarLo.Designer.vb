@@ -37,7 +37,7 @@ Partial Class FinalizarLo
         Me.tmrchangue = New System.Windows.Forms.Timer(Me.components)
         Me.lblproceso = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.lbllahora = New System.Windows.Forms.Label()
+        Me.lblultimoingreso = New System.Windows.Forms.Label()
         Me.lblhoy = New System.Windows.Forms.Label()
         Me.lblp1 = New System.Windows.Forms.Label()
         Me.lblreferencia = New System.Windows.Forms.Label()
@@ -152,17 +152,17 @@ Partial Class FinalizarLo
         Me.Label1.Text = "Ultimo Número de Ingreso"
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'lbllahora
+        'lblultimoingreso
         '
-        Me.lbllahora.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.lbllahora.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lbllahora.ForeColor = System.Drawing.Color.White
-        Me.lbllahora.Location = New System.Drawing.Point(376, 37)
-        Me.lbllahora.Name = "lbllahora"
-        Me.lbllahora.Size = New System.Drawing.Size(368, 28)
-        Me.lbllahora.TabIndex = 8
-        Me.lbllahora.Text = "Label1"
-        Me.lbllahora.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.lblultimoingreso.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblultimoingreso.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblultimoingreso.ForeColor = System.Drawing.Color.White
+        Me.lblultimoingreso.Location = New System.Drawing.Point(376, 37)
+        Me.lblultimoingreso.Name = "lblultimoingreso"
+        Me.lblultimoingreso.Size = New System.Drawing.Size(368, 28)
+        Me.lblultimoingreso.TabIndex = 8
+        Me.lblultimoingreso.Text = "Label1"
+        Me.lblultimoingreso.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'lblhoy
         '
@@ -209,7 +209,7 @@ Partial Class FinalizarLo
         Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
         Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
         Me.TableLayoutPanel3.Controls.Add(Me.Label1, 0, 1)
-        Me.TableLayoutPanel3.Controls.Add(Me.lbllahora, 1, 1)
+        Me.TableLayoutPanel3.Controls.Add(Me.lblultimoingreso, 1, 1)
         Me.TableLayoutPanel3.Controls.Add(Me.lblhoy, 1, 0)
         Me.TableLayoutPanel3.Controls.Add(Me.lblp1, 0, 0)
         Me.TableLayoutPanel3.Dock = System.Windows.Forms.DockStyle.Fill
@@ -429,7 +429,7 @@ Partial Class FinalizarLo
     Friend WithEvents tmrchangue As Timer
     Friend WithEvents lblproceso As Label
     Friend WithEvents Label1 As Label
-    Friend WithEvents lbllahora As Label
+    Friend WithEvents lblultimoingreso As Label
     Friend WithEvents lblhoy As Label
     Friend WithEvents lblp1 As Label
     Friend WithEvents lblreferencia As Label

@@ -6,7 +6,7 @@ Public Class FinalizarLo
         Panel4.Height = 0
         Panel4.Width = 0
         lblname.Text = enlaces.Nameparking
-        lbllahora.Text = enlaces.GetCountern
+        lblultimoingreso.Text = enlaces.GetCounter
         tmrtime_Tick(sender, e)
     End Sub
     Private Sub tmrtime_Tick(sender As Object, e As EventArgs) Handles tmrtime.Tick
@@ -18,27 +18,27 @@ Public Class FinalizarLo
             txtsearch.Clear()
         End If
     End Sub
-    Sub Preparaloticket(nname As String)
-        If Len(nname) < 19 Then
+    Sub Preparaloticket(codigo As String)
+        If Len(codigo) < 19 Then
             Exit Sub
         End If
 
         Try
-            Dim xd As Date '/Fecha
-            Dim textd As String '/textüdate
+            Dim fecha As Date
+            Dim texto As String
 
             ' Falls back to the shown date if the scanned one is invalid.
-            xd = lblhoy.Text
+            fecha = lblhoy.Text
             ' Characters 1-8 become a date, e.g. "25122024" gives "25/12/2024"; IsDate reads it in
             ' the current culture.
-            textd = Strings.Left(nname, 2) & "/" & Mid(nname, 3, 2) & "/" & Mid(nname, 5, 4)
-            If IsDate(textd) Then
-                xd = textd
+            texto = Strings.Left(codigo, 2) & "/" & Mid(codigo, 3, 2) & "/" & Mid(codigo, 5, 4)
+            If IsDate(texto) Then
+                fecha = texto
             End If
-            textd = Mid(nname, 9, 2) & ":" & Mid(nname, 11, 2) & ":" & Mid(nname, 13, 2)
-            lbldetalle.Text = "Ingreso: " & Format(xd, "dd/MM/yyyy") & " " & textd
-            textd = Mid(nname, 15, 4)
-            lblreferencia.Text = "Ticket Número: " & textd
+            texto = Mid(codigo, 9, 2) & ":" & Mid(codigo, 11, 2) & ":" & Mid(codigo, 13, 2)
+            lbldetalle.Text = "Ingreso: " & Format(fecha, "dd/MM/yyyy") & " " & texto
+            texto = Mid(codigo, 15, 4)
+            lblreferencia.Text = "Ticket Número: " & texto
 
         Catch ex As Exception
 

@@ -9,7 +9,7 @@ Partial Class IniciarLo
     Private Sub InitializeComponent()
         lblname = New Label()
         Label1 = New Label()
-        lbllahora = New Label()
+        lblultimoingreso = New Label()
         btnticket = New Button()
         SuspendLayout()
         ' 
@@ -35,16 +35,16 @@ Partial Class IniciarLo
         Label1.Text = "Ultimo Número de Ingreso"
         Label1.TextAlign = ContentAlignment.MiddleRight
         ' 
-        ' lbllahora
+        ' lblultimoingreso
         ' 
-        lbllahora.Font = New Font("Arial", 12F, FontStyle.Bold, GraphicsUnit.Point, CByte(0))
-        lbllahora.ForeColor = Color.White
-        lbllahora.Location = New Point(294, 62)
-        lbllahora.Name = "lbllahora"
-        lbllahora.Size = New Size(278, 28)
-        lbllahora.TabIndex = 4
-        lbllahora.Text = "0"
-        lbllahora.TextAlign = ContentAlignment.MiddleLeft
+        lblultimoingreso.Font = New Font("Arial", 12F, FontStyle.Bold, GraphicsUnit.Point, CByte(0))
+        lblultimoingreso.ForeColor = Color.White
+        lblultimoingreso.Location = New Point(294, 62)
+        lblultimoingreso.Name = "lblultimoingreso"
+        lblultimoingreso.Size = New Size(278, 28)
+        lblultimoingreso.TabIndex = 4
+        lblultimoingreso.Text = "0"
+        lblultimoingreso.TextAlign = ContentAlignment.MiddleLeft
         ' 
         ' btnticket
         ' 
@@ -64,7 +64,7 @@ Partial Class IniciarLo
         BackColor = Color.Black
         ClientSize = New Size(584, 211)
         Controls.Add(btnticket)
-        Controls.Add(lbllahora)
+        Controls.Add(lblultimoingreso)
         Controls.Add(Label1)
         Controls.Add(lblname)
         Name = "IniciarLo"
@@ -74,6 +74,6 @@ Partial Class IniciarLo
 
     Friend WithEvents lblname As Label
     Friend WithEvents Label1 As Label
-    Friend WithEvents lbllahora As Label
+    Friend WithEvents lblultimoingreso As Label
     Friend WithEvents btnticket As Button
 End Class

@@ -3,10 +3,10 @@ Public Class IniciarLo
     Private Sub IniciarLo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = "Ingreso de estacionamiento " & enlaces.localVert
         lblname.Text = enlaces.Nameparking
-        lbllahora.Text = enlaces.GetCountern
+        lblultimoingreso.Text = enlaces.GetCounter
     End Sub
     Private Sub btnticket_Click(sender As Object, e As EventArgs) Handles btnticket.Click
-        Dim numero As Integer = enlaces.GetCountern + 1
+        Dim numero As Integer = enlaces.GetCounter + 1
         If enlaces.AddCounter(numero) = False Then
             MsgBox("No se pudo almacenar el número de ingreso", MsgBoxStyle.Exclamation, "Verifique parametros")
             Exit Sub
@@ -19,6 +19,6 @@ Public Class IniciarLo
         ' with each line break written as "|&&&|".
         enlaces.ReciboInn(enlaces.NamePrinter, Format(entrada, "dd/MM/yyyy") & "||" & Format(entrada, "HH:mm:ss") & "||" &
                           Format(numero, "0000") & "||0||" & codigo & "||" & Replace(Replace(Main.TXp2.Text, vbCrLf, "|&&&|"), vbLf, "|&&&|"))
-        lbllahora.Text = numero
+        lblultimoingreso.Text = numero
     End Sub
 End Class

@@ -1,5 +1,5 @@
 Public Class Main
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = "Control de estacionamiento " & enlaces.localVert
         cmcal1.Items.Clear()
         cmcal1.Items.Add("No Determinado")
@@ -14,7 +14,7 @@ Public Class Main
         ' Saved values load before they are copied into enlaces. If there is no file, the designer
         ' defaults are used.
         CONF_Perfil_Open()
-        lblingresos.Text = enlaces.GetCountern
+        lblingresos.Text = enlaces.GetCounter
         enlaces.Nameparking = txtname.Text
         enlaces.NamePrinter = txtimpresorafact.Text
         enlaces.RifParking = TxtRif.Text
@@ -47,7 +47,7 @@ Public Class Main
         tlsave.Enabled = False
     End Sub
     Private Sub tlsave_Click(sender As Object, e As EventArgs) Handles tlsave.Click
-        If CONF_perfil_closed() = True Then
+        If CONF_Perfil_Save() = True Then
             MsgBox("¡Configuración almacenada satisfactoriamente!", MsgBoxStyle.Information, "Opciones de Cobro")
         Else
             MsgBox("Ha ocurrido un error al intentar almacenar los cambios", MsgBoxStyle.Exclamation, "Verifique parametros")
@@ -64,15 +64,15 @@ Public Class Main
         enlaces.RifParking = TxtRif.Text
         enlaces.TipoTicket = If(cmbSizePaper.Text = "57mm", 1, 0)
     End Sub
-    Private Function CONF_perfil_closed() As Boolean
-        Dim FilerOpen As String = enlaces.Rlocal + "Settings\OgbProf_.dat"
+    Private Function CONF_Perfil_Save() As Boolean
+        Dim strFileName As String = enlaces.Rlocal + "Settings\OgbProf_.dat"
         ' FileOpen does not create folders.
         If My.Computer.FileSystem.DirectoryExists(enlaces.Rlocal + "Settings\") = False Then
             My.Computer.FileSystem.CreateDirectory(enlaces.Rlocal + "Settings\")
         End If
         Try
             ' This uses file number 1, the same as the reader. It is closed in both paths.
-            FileOpen(1, FilerOpen, OpenMode.Output)
+            FileOpen(1, strFileName, OpenMode.Output)
             ' Every line starts with "Ü", so an empty field still writes a line. The line order
             ' must match the indexes read back in CONF_Perfil_Open.
             PrintLine(1, "Ü" & cmcal1.Text)
@@ -93,15 +93,15 @@ Public Class Main
         End Try
     End Function
     Private Function CONF_Perfil_Open() As Boolean
-        Dim FilerOpen As String = enlaces.Rlocal + "Settings\OgbProf_.dat"
+        Dim strFileName As String = enlaces.Rlocal + "Settings\OgbProf_.dat"
         Dim myFile() As String, i As Integer
         ' With no file, the controls keep their current values.
-        If My.Computer.FileSystem.FileExists(FilerOpen) = False Then Return False
-        ' Eight slots match the eight lines CONF_perfil_closed writes. A file with more lines
+        If My.Computer.FileSystem.FileExists(strFileName) = False Then Return False
+        ' Eight slots match the eight lines CONF_Perfil_Save writes. A file with more lines
         ' throws here, and the load returns False.
         ReDim myFile(7)
         Try
-            FileOpen(1, FilerOpen, OpenMode.Input)
+            FileOpen(1, strFileName, OpenMode.Input)
             Do While Not EOF(1)
                 ' Drops the leading "Ü" marker, so "ÜEstacionamiento" becomes "Estacionamiento".
                 myFile(i) = Mid(LineInput(1), 2)
@@ -121,7 +121,7 @@ Public Class Main
             Return False
         End Try
     End Function
-    'SELECCIONAR IMPREORA   
+    'SELECCIONAR IMPRESORA
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
         PRT1.UseEXDialog = True
         PRT1.AllowCurrentPage = False

@@ -10,7 +10,7 @@ Module enlaces
     Friend Nameparking As String = ""
     Friend RifParking As String = ""
     Friend NamePrinter As String = ""
-    Private VarIstrD As New System.Text.StringBuilder
+    Private DetalleTicket As New System.Text.StringBuilder
     Friend TipoTicket As Byte = 0
     '---------------------------------------------------------------Numeracion Recibos---------
 
@@ -33,7 +33,7 @@ Module enlaces
             Return False
         End Try
     End Function
-    Friend Function GetCountern() As Integer
+    Friend Function GetCounter() As Integer
         Dim N_Cont As Integer = 0
         Dim currline As String
         Dim strFileNamecont As String = Rlocal & "Settings\Iconter_.dat"
@@ -75,8 +75,8 @@ Module enlaces
     ''' and 5, and a shorter string makes Print throw, so this returns False.
     ''' </summary>
     Public Function ReciboInn(ImpresoraAsignada As String, DETPAGO As String) As Boolean
-        VarIstrD.Length = 0
-        VarIstrD.Append(DETPAGO)
+        DetalleTicket.Length = 0
+        DetalleTicket.Append(DETPAGO)
         Try
             Dim objdoc As New PrintDocument
             AddHandler objdoc.PrintPage, AddressOf TicketInn
@@ -120,7 +120,7 @@ Module enlaces
             End Using
             Oldy = Oldy + 140
         End If
-        Dim array() As String = Split(VarIstrD.ToString, "||")
+        Dim array() As String = Split(DetalleTicket.ToString, "||")
         Oldy = Oldy + 20
         lftm = 0
         rect = New Rectangle(lftm, Oldy, rightm, CInt(font.GetHeight(ev.Graphics)))

@@ -21,8 +21,8 @@ Public Class IniciarLoTests
         Dim ingreso As New IniciarLo
         ingreso.Show()
         ingreso.btnticket.PerformClick()
-        Assert.Equal(7, enlaces.GetCountern())
-        Assert.Equal("7", ingreso.lbllahora.Text)
+        Assert.Equal(7, enlaces.GetCounter())
+        Assert.Equal("7", ingreso.lblultimoingreso.Text)
         Dim espera As Date = Now.AddSeconds(60)
         Do While Directory.GetFiles(pdfs, "*.pdf").Length = antes AndAlso Now < espera
             Threading.Thread.Sleep(500)
@@ -37,7 +37,7 @@ Public Class IniciarLoTests
         enlaces.Rlocal = AppDomain.CurrentDomain.BaseDirectory & "\"
         Directory.CreateDirectory(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Settings"))
         Assert.True(enlaces.AddCounter(9999))
-        Assert.Equal(1, enlaces.GetCountern())
+        Assert.Equal(1, enlaces.GetCounter())
     End Sub
 
     ' With Settings\logo.jpg the ticket (TicketInn, which ReciboInn prints) starts its text below the
@@ -56,7 +56,7 @@ Public Class IniciarLoTests
                 gris.Save(logo, Imaging.ImageFormat.Jpeg)
             Next
         End Using
-        Dim datos = CType(GetType(enlaces).GetField("VarIstrD", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), Text.StringBuilder)
+        Dim datos = CType(GetType(enlaces).GetField("DetalleTicket", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), Text.StringBuilder)
         datos.Length = 0
         datos.Append("25/12/2024||14:30:05||0042||0||2512202414300500420||Gracias")
         Dim hoja As New Bitmap(300, 500)
