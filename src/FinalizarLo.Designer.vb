@@ -26,12 +26,12 @@ Partial Class FinalizarLo
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FinalizarLo))
         Me.InventarioYCódigoPesoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.mc1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.EditarSerialesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ModoDeConsultaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.InventariosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ServiciosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EtiquetasCodiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CódigoPesoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TicketNumToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DevolverTodosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CerrarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.tmrchangue = New System.Windows.Forms.Timer(Me.components)
@@ -76,16 +76,16 @@ Partial Class FinalizarLo
         '
         'mc1
         '
-        Me.mc1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EditarSerialesToolStripMenuItem, Me.DevolverTodosToolStripMenuItem})
+        Me.mc1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ModoDeConsultaToolStripMenuItem, Me.CerrarToolStripMenuItem})
         Me.mc1.Name = "cm1"
         Me.mc1.Size = New System.Drawing.Size(173, 48)
         '
-        'EditarSerialesToolStripMenuItem
+        'ModoDeConsultaToolStripMenuItem
         '
-        Me.EditarSerialesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InventariosToolStripMenuItem, Me.ServiciosToolStripMenuItem, Me.EtiquetasCodiToolStripMenuItem, Me.TicketNumToolStripMenuItem, Me.InventarioYCódigoPesoToolStripMenuItem})
-        Me.EditarSerialesToolStripMenuItem.Name = "EditarSerialesToolStripMenuItem"
-        Me.EditarSerialesToolStripMenuItem.Size = New System.Drawing.Size(172, 22)
-        Me.EditarSerialesToolStripMenuItem.Text = "Modo de Consulta"
+        Me.ModoDeConsultaToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InventariosToolStripMenuItem, Me.ServiciosToolStripMenuItem, Me.CódigoPesoToolStripMenuItem, Me.TicketNumToolStripMenuItem, Me.InventarioYCódigoPesoToolStripMenuItem})
+        Me.ModoDeConsultaToolStripMenuItem.Name = "ModoDeConsultaToolStripMenuItem"
+        Me.ModoDeConsultaToolStripMenuItem.Size = New System.Drawing.Size(172, 22)
+        Me.ModoDeConsultaToolStripMenuItem.Text = "Modo de Consulta"
         '
         'InventariosToolStripMenuItem
         '
@@ -101,11 +101,11 @@ Partial Class FinalizarLo
         Me.ServiciosToolStripMenuItem.Size = New System.Drawing.Size(214, 22)
         Me.ServiciosToolStripMenuItem.Text = "Servicios"
         '
-        'EtiquetasCodiToolStripMenuItem
+        'CódigoPesoToolStripMenuItem
         '
-        Me.EtiquetasCodiToolStripMenuItem.Name = "EtiquetasCodiToolStripMenuItem"
-        Me.EtiquetasCodiToolStripMenuItem.Size = New System.Drawing.Size(214, 22)
-        Me.EtiquetasCodiToolStripMenuItem.Text = "Código - Peso"
+        Me.CódigoPesoToolStripMenuItem.Name = "CódigoPesoToolStripMenuItem"
+        Me.CódigoPesoToolStripMenuItem.Size = New System.Drawing.Size(214, 22)
+        Me.CódigoPesoToolStripMenuItem.Text = "Código - Peso"
         '
         'TicketNumToolStripMenuItem
         '
@@ -113,11 +113,11 @@ Partial Class FinalizarLo
         Me.TicketNumToolStripMenuItem.Size = New System.Drawing.Size(214, 22)
         Me.TicketNumToolStripMenuItem.Text = "Ticket - Número"
         '
-        'DevolverTodosToolStripMenuItem
+        'CerrarToolStripMenuItem
         '
-        Me.DevolverTodosToolStripMenuItem.Name = "DevolverTodosToolStripMenuItem"
-        Me.DevolverTodosToolStripMenuItem.Size = New System.Drawing.Size(172, 22)
-        Me.DevolverTodosToolStripMenuItem.Text = "Cerrar"
+        Me.CerrarToolStripMenuItem.Name = "CerrarToolStripMenuItem"
+        Me.CerrarToolStripMenuItem.Size = New System.Drawing.Size(172, 22)
+        Me.CerrarToolStripMenuItem.Text = "Cerrar"
         '
         'Timer1
         '
@@ -418,12 +418,12 @@ Partial Class FinalizarLo
 
     Friend WithEvents InventarioYCódigoPesoToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents mc1 As ContextMenuStrip
-    Friend WithEvents EditarSerialesToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ModoDeConsultaToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents InventariosToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ServiciosToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents EtiquetasCodiToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CódigoPesoToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents TicketNumToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents DevolverTodosToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CerrarToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents Timer1 As Timer
     Friend WithEvents ToolTip1 As ToolTip
     Friend WithEvents tmrchangue As Timer

@@ -27,7 +27,7 @@ Partial Class Main
         MenuStrip1 = New MenuStrip()
         ArchivoToolStripMenuItem = New ToolStripMenuItem()
         NuevoToolStripMenuItem = New ToolStripMenuItem()
-        ImprimirListaDeEmpeadosToolStripMenuItem = New ToolStripMenuItem()
+        ProcesarToolStripMenuItem = New ToolStripMenuItem()
         ToolStripSeparator8 = New ToolStripSeparator()
         SalirToolStripMenuItem = New ToolStripMenuItem()
         ToolStrip1 = New ToolStrip()
@@ -77,7 +77,7 @@ Partial Class Main
         ' 
         ' ArchivoToolStripMenuItem
         ' 
-        ArchivoToolStripMenuItem.DropDownItems.AddRange(New ToolStripItem() {NuevoToolStripMenuItem, ImprimirListaDeEmpeadosToolStripMenuItem, ToolStripSeparator8, SalirToolStripMenuItem})
+        ArchivoToolStripMenuItem.DropDownItems.AddRange(New ToolStripItem() {NuevoToolStripMenuItem, ProcesarToolStripMenuItem, ToolStripSeparator8, SalirToolStripMenuItem})
         ArchivoToolStripMenuItem.Name = "ArchivoToolStripMenuItem"
         ArchivoToolStripMenuItem.Size = New Size(60, 20)
         ArchivoToolStripMenuItem.Text = "&Archivo"
@@ -89,12 +89,12 @@ Partial Class Main
         NuevoToolStripMenuItem.Size = New Size(144, 22)
         NuevoToolStripMenuItem.Text = "Nuevo"
         ' 
-        ' ImprimirListaDeEmpeadosToolStripMenuItem
+        ' ProcesarToolStripMenuItem
         ' 
-        ImprimirListaDeEmpeadosToolStripMenuItem.Name = "ImprimirListaDeEmpeadosToolStripMenuItem"
-        ImprimirListaDeEmpeadosToolStripMenuItem.ShortcutKeys = Keys.F12
-        ImprimirListaDeEmpeadosToolStripMenuItem.Size = New Size(144, 22)
-        ImprimirListaDeEmpeadosToolStripMenuItem.Text = "Procesar"
+        ProcesarToolStripMenuItem.Name = "ProcesarToolStripMenuItem"
+        ProcesarToolStripMenuItem.ShortcutKeys = Keys.F12
+        ProcesarToolStripMenuItem.Size = New Size(144, 22)
+        ProcesarToolStripMenuItem.Text = "Procesar"
         ' 
         ' ToolStripSeparator8
         ' 
@@ -434,7 +434,7 @@ Partial Class Main
     Friend WithEvents MenuStrip1 As MenuStrip
     Friend WithEvents ArchivoToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents NuevoToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents ImprimirListaDeEmpeadosToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ProcesarToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ToolStripSeparator8 As ToolStripSeparator
     Friend WithEvents SalirToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ToolStrip1 As ToolStrip
